@@ -1,0 +1,93 @@
+Public Class LanreRio_File
+
+    Private Sub LanreRio_File_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Label_Version.Text = String.Format("Version: {0}", My.Application.Info.Version.ToString)
+        Read_Extensions()
+
+    End Sub
+
+    Private Function GetMyStrings(ByVal RegKeyLocation As String) As String
+
+        TextBox_Extension.Clear()
+        ListBox_Extensions.Items.Clear()
+
+        TextBox_Status.Text = "Reading extensions... "
+        Dim i As Integer
+        Dim strSubKeyName As String = ""
+        ' OpenSubKey returns Nothing when the key is absent, and the next line then throws.
+        Dim NextKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyLocation)
+        Dim arrSubKeyNames() As String = NextKey.GetSubKeyNames
+
+        For i = 0 To arrSubKeyNames.Length - 1
+            ' Lets the form repaint during long lists; other clicks can also run mid-loop.
+            Application.DoEvents()
+            strSubKeyName = arrSubKeyNames(i)
+            ListBox_Extensions.Items.AddRange(New Object() {strSubKeyName})
+        Next
+        TextBox_Status.Text = "Done reading extensions."
+
+        Return Nothing
+    End Function
+
+    Private Sub Button_ReadKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ReadKeys.Click
+        Read_Extensions()
+    End Sub
+
+    Private Function Read_Extensions()
+
+        Dim RegKeyLocation As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts"
+
+        GetMyStrings(RegKeyLocation)
+
+        Return Nothing
+    End Function
+
+    Private Sub Button_Remove_Extension_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Remove_Extension.Click
+        If TextBox_Extension.Text <> "" Then
+            Try
+                ' The text box is disabled and filled only from the list selection, so this names
+                ' a listed subkey.
+                Dim RegKeyLocation As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts\" & TextBox_Extension.Text
+                Try
+                    ' UserChoice is removed on its own first so a failure there does not stop the
+                    ' tree delete below; errors from either delete are ignored.
+                    Microsoft.Win32.Registry.CurrentUser.DeleteSubKey(RegKeyLocation & "\UserChoice")
+                Catch ex As Exception
+
+                End Try
+
+                Try
+                    Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(RegKeyLocation)
+                Catch ex As Exception
+
+                End Try
+
+                RegKeyLocation = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts"
+                ' The list is rebuilt even if a delete failed, so a key that could not be removed
+                ' stays listed; the message below shows only when this re-read throws.
+                GetMyStrings(RegKeyLocation)
+            Catch ex As Exception
+                TextBox_Status.Text = "Unable to delete key."
+            End Try
+        Else
+
+            TextBox_Status.Text = "You need to choose an extension first."
+
+        End If
+    End Sub
+
+    Private Sub LinkLabel_LanreRio_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_LanreRio.LinkClicked
+
+        Try
+            Process.Start("http://toolmaker.example/")
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub ListBox_Extensions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox_Extensions.SelectedIndexChanged
+        TextBox_Extension.Text = ListBox_Extensions.Text
+    End Sub
+End Class
