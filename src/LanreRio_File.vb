@@ -1,5 +1,7 @@
 Public Class LanreRio_File
 
+    Private ReadCount As Integer
+
     Private Sub LanreRio_File_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Label_Version.Text = String.Format("Version: {0}", My.Application.Info.Version.ToString)
@@ -13,15 +15,20 @@ Public Class LanreRio_File
         ListBox_Extensions.Items.Clear()
 
         TextBox_Status.Text = "Reading extensions... "
+        ReadCount += 1
+        Dim MyReadCount As Integer = ReadCount
         Dim i As Integer
         Dim strSubKeyName As String = ""
         ' OpenSubKey returns Nothing when the key is absent, and the next line then throws.
         Dim NextKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyLocation)
         Dim arrSubKeyNames() As String = NextKey.GetSubKeyNames
+        NextKey.Close()
 
         For i = 0 To arrSubKeyNames.Length - 1
-            ' Lets the form repaint during long lists; other clicks can also run mid-loop.
+            ' Lets the form repaint during long lists; other clicks can also run mid-loop, and a
+            ' read they start rebuilds the whole list, so this one stops adding its older names.
             Application.DoEvents()
+            If MyReadCount <> ReadCount Then Return Nothing
             strSubKeyName = arrSubKeyNames(i)
             ListBox_Extensions.Items.AddRange(New Object() {strSubKeyName})
         Next
@@ -49,9 +56,10 @@ Public Class LanreRio_File
                 ' The text box is disabled and filled only from the list selection, so this names
                 ' a listed subkey.
                 Dim RegKeyLocation As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts\" & TextBox_Extension.Text
+                Dim blnDeleted As Boolean = True
                 Try
                     ' UserChoice is removed on its own first so a failure there does not stop the
-                    ' tree delete below; errors from either delete are ignored.
+                    ' tree delete below; an error here is ignored, one from the tree delete is shown.
                     Microsoft.Win32.Registry.CurrentUser.DeleteSubKey(RegKeyLocation & "\UserChoice")
                 Catch ex As Exception
 
@@ -60,13 +68,14 @@ Public Class LanreRio_File
                 Try
                     Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(RegKeyLocation)
                 Catch ex As Exception
-
+                    blnDeleted = False
                 End Try
 
                 RegKeyLocation = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts"
                 ' The list is rebuilt even if a delete failed, so a key that could not be removed
-                ' stays listed; the message below shows only when this re-read throws.
+                ' stays listed; the message below shows when the tree delete failed or this re-read throws.
                 GetMyStrings(RegKeyLocation)
+                If Not blnDeleted Then TextBox_Status.Text = "Unable to delete key."
             Catch ex As Exception
                 TextBox_Status.Text = "Unable to delete key."
             End Try
