@@ -9,7 +9,7 @@ Public Class LanreRio_File
 
     End Sub
 
-    Private Function GetMyStrings(ByVal RegKeyLocation As String) As String
+    Private Function ListSubKeyNames(ByVal RegKeyLocation As String) As String
 
         TextBox_Extension.Clear()
         ListBox_Extensions.Items.Clear()
@@ -45,7 +45,7 @@ Public Class LanreRio_File
 
         Dim RegKeyLocation As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts"
 
-        GetMyStrings(RegKeyLocation)
+        ListSubKeyNames(RegKeyLocation)
 
         Return Nothing
     End Function
@@ -74,7 +74,7 @@ Public Class LanreRio_File
                 RegKeyLocation = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts"
                 ' The list is rebuilt even if a delete failed, so a key that could not be removed
                 ' stays listed; the message below shows when the tree delete failed or this re-read throws.
-                GetMyStrings(RegKeyLocation)
+                ListSubKeyNames(RegKeyLocation)
                 If Not blnDeleted Then TextBox_Status.Text = "Unable to delete key."
             Catch ex As Exception
                 TextBox_Status.Text = "Unable to delete key."
