@@ -20,9 +20,9 @@ Public Class LanreRio_File
         Dim i As Integer
         Dim strSubKeyName As String = ""
         ' OpenSubKey returns Nothing when the key is absent, and the next line then throws.
-        Dim NextKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyLocation)
-        Dim arrSubKeyNames() As String = NextKey.GetSubKeyNames
-        NextKey.Close()
+        Dim RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyLocation)
+        Dim arrSubKeyNames() As String = RegKey.GetSubKeyNames
+        RegKey.Close()
 
         For i = 0 To arrSubKeyNames.Length - 1
             ' Lets the form repaint during long lists; other clicks can also run mid-loop, and a
