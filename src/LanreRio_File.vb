@@ -18,7 +18,6 @@ Public Class LanreRio_File
         ReadCount += 1
         Dim MyReadCount As Integer = ReadCount
         Dim i As Integer
-        Dim strSubKeyName As String = ""
         ' OpenSubKey returns Nothing when the key is absent, and the next line then throws.
         Dim RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegKeyLocation)
         Dim arrSubKeyNames() As String = RegKey.GetSubKeyNames
@@ -29,8 +28,7 @@ Public Class LanreRio_File
             ' read they start rebuilds the whole list, so this one stops adding its older names.
             Application.DoEvents()
             If MyReadCount <> ReadCount Then Return Nothing
-            strSubKeyName = arrSubKeyNames(i)
-            ListBox_Extensions.Items.AddRange(New Object() {strSubKeyName})
+            ListBox_Extensions.Items.Add(arrSubKeyNames(i))
         Next
         TextBox_Status.Text = "Done reading extensions."
 
